@@ -6,12 +6,17 @@ Public Class CajasDataSetTests
     Private Shared Function TwoCajas() As CajasDataSet
         Dim ds As New CajasDataSet()
         ds.Cajas.AddCajasRow(Guid.NewGuid(), 1, Guid.NewGuid(), Day, Day.AddHours(8), 100, 50, 20, 130, 10, 5, "PC1", Day, Guid.NewGuid(), 3, Day.AddDays(1), Guid.NewGuid(), 4)
+        ds.Cajas.AddCajasRow(NewRequiredCaja(ds, 2))
+        Return ds
+    End Function
+
+    ' A detached caja with only the required columns set.
+    Private Shared Function NewRequiredCaja(ds As CajasDataSet, sucursalId As Integer) As CajasDataSet.CajasRow
         Dim row = ds.Cajas.NewCajasRow()
         row.Id = Guid.NewGuid()
-        row.SucursalId = 2
+        row.SucursalId = sucursalId
         row.Fecha = Day
-        ds.Cajas.AddCajasRow(row)
-        Return ds
+        Return row
     End Function
 
     Private Shared Sub AssertSameCajas(expected As CajasDataSet, actual As CajasDataSet)
@@ -78,20 +83,15 @@ Public Class CajasDataSetTests
         Assert.True(full.IsSaldoNull())
 
         For Each required In {"Id", "SucursalId", "Fecha"}
-            Dim row = ds.Cajas.NewCajasRow()
-            row.Id = Guid.NewGuid()
-            row.SucursalId = 5
-            row.Fecha = Day
+            Dim row = NewRequiredCaja(ds, 5)
             Assert.Throws(Of NoNullAllowedException)(
                 Sub()
                     row(required) = DBNull.Value
                     ds.Cajas.AddCajasRow(row)
                 End Sub)
         Next
-        Dim twin = ds.Cajas.NewCajasRow()
+        Dim twin = NewRequiredCaja(ds, 5)
         twin.Id = full.Id
-        twin.SucursalId = 5
-        twin.Fecha = Day
         Assert.Throws(Of ConstraintException)(Sub() ds.Cajas.AddCajasRow(twin))
     End Sub
 
