@@ -43,10 +43,7 @@ Public Class CajasDataSetTests
         Dim r = ds.Cajas.AddCajasRow(values(0), values(1), values(2), values(3), values(4), values(5), values(6), values(7), values(8), values(9), values(10), values(11), values(12), values(13), values(14), values(15), values(16), values(17))
         Assert.Equal(values, New Object() {r.Id, r.SucursalId, r.OperadorId, r.Fecha, r.FCierre, r.Inicio, r.Ingresos, r.Egresos, r.Saldo, r.Cheques, r.Bonos, r.PcAlta, r.FechaAlta, r.OperadorAltaId, r.SucursalAltaId, r.FechaModificacion, r.OperadorModificacionId, r.SucursalModificacionId})
 
-        Dim row = ds.Cajas.NewCajasRow()
-        row.Id = Guid.NewGuid()
-        row.SucursalId = 2
-        row.Fecha = Day
+        Dim row = NewRequiredCaja(ds, 2)
         row.Saldo = 7
         ds.Cajas.AddCajasRow(row)
         Assert.Equal(2, ds.Cajas.Count)
